@@ -192,7 +192,7 @@ Public Class FrmAdd
                                 Clearall()
                                 obvTest_Details = testcollection.Item(currentPosition)
                                 lblCurrentquestion.Text = obvTest_Details.QuestionNumber.ToString()
-                                PictureBox1.Load(obvTest_Details.path)
+                                PictureBox1.Load(obvTest_Details.path.Replace("\"c, Path.DirectorySeparatorChar))
                                 dialog.FileName = obvTest_Details.path
                                 txtWords.Text = obvTest_Details.WordName
                             Else
@@ -246,7 +246,7 @@ Public Class FrmAdd
             If testcollection.ContainsKey(currentPosition) Then
 
                 obvTest_Details = testcollection.Item(currentPosition)
-                PictureBox1.Load(obvTest_Details.path)
+                PictureBox1.Load(obvTest_Details.path.Replace("\"c, Path.DirectorySeparatorChar))
                 dialog.FileName = obvTest_Details.path
                 txtWords.Text = obvTest_Details.WordName
                 lblCurrentquestion.Text = currentPosition.ToString()
@@ -307,7 +307,7 @@ Public Class FrmAdd
                 txtWords.Text = ds.Tables(0).Rows(0).Item("WordName").ToString()
                 txtTestName.Text = ListBox1.Text
                 If File.Exists(Application.StartupPath & "\\Images\\" & ds.Tables(0).Rows(0).Item("Image").ToString()) Then
-                    PictureBox1.Load(Application.StartupPath & "\\Images\\" & ds.Tables(0).Rows(0).Item("Image").ToString())
+                    PictureBox1.Load((Application.StartupPath & "\\Images\\" & ds.Tables(0).Rows(0).Item("Image").ToString()).Replace("\"c, Path.DirectorySeparatorChar))
                     dialog.FileName = Application.StartupPath & "\\Images\\" & ds.Tables(0).Rows(0).Item("Image").ToString()
                 End If
                 totalquesation = Convert.ToInt32(NumericUpDown1.Value)

@@ -25,7 +25,6 @@ Public Class FrmEnterName
     End Sub
 
     Private Sub FrmEnterName_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
     End Sub
 
 End Class

@@ -25,18 +25,17 @@ Public Class FrmFinish
     End Sub
     Private Sub btn_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_exit.Click
         ' Counts down because each closed form leaves OpenForms, shifting later indices; this form
-        ' is left for Application.Exit.
+        ' closes last, as under Mono Application.Exit alone leaves the program running from here.
         For i As Integer = My.Application.OpenForms.Count - 1 To 0 Step -1
             If My.Application.OpenForms.Item(i) IsNot Me Then
                 My.Application.OpenForms.Item(i).Close()
             End If
         Next
-
+        Me.Close()
         Application.Exit()
     End Sub
 
     Private Sub FrmFinish_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
     End Sub
 
     Private Sub FrmFinish_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -154,7 +154,12 @@ Public Class FrmMain
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim u As String = "http://www.spellingtests.example"
-        System.Diagnostics.Process.Start(u)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            ' Mono's Process.Start(url) finds xdg-open but never runs it, so the address is handed to it.
+            System.Diagnostics.Process.Start("xdg-open", u)
+        Else
+            System.Diagnostics.Process.Start(u)
+        End If
 
     End Sub
 End Class

@@ -32,6 +32,5 @@ Public Class FrmPassword
     End Sub
 
     Private Sub FrmPassword_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
     End Sub
 End Class

@@ -53,7 +53,6 @@ Public Class FrmTest
         reader.Speak(answer)
     End Sub
     Private Sub FrmTest_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
     End Sub
 
     Private Sub FrmTest_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -91,7 +90,7 @@ Public Class FrmTest
                 ' Counter is zero-based, so counter 0 of 5 shows "1  of  5".
                 lbl_counter.Text = (counter + 1).ToString & "  of  " & totalQues.ToString()
                 If IO.File.Exists(Application.StartupPath & "\\Images\\" & dtQuesation.Rows(counter).Item("Image").ToString()) Then
-                    PictureBox1.Load(Application.StartupPath & "\\Images\\" & dtQuesation.Rows(counter).Item("Image").ToString())
+                    PictureBox1.Load((Application.StartupPath & "\\Images\\" & dtQuesation.Rows(counter).Item("Image").ToString()).Replace("\"c, IO.Path.DirectorySeparatorChar))
                 End If
             End If
             txt_answer.Text = ""
