@@ -45,7 +45,6 @@ Public Class FrmMain
     End Sub
 
     Private Sub FrmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
     End Sub
 
     Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -62,6 +61,7 @@ Public Class FrmMain
                 obvFrmEnterName = New FrmEnterName
                 obvFrmEnterName.ShowDialog()
                 obvFrmEnterName.BringToFront()
+                obvFrmEnterName.Dispose()
             Else
                 MessageBox.Show("Please Select Test From List")
             End If
@@ -88,6 +88,7 @@ Public Class FrmMain
         obvFrmPassword = New FrmPassword
         obvFrmPassword.ShowDialog()
         obvFrmPassword.BringToFront()
+        obvFrmPassword.Dispose()
 
     End Sub
 
@@ -135,6 +136,7 @@ Public Class FrmMain
         obvFrmAdd = New FrmAdd
         obvFrmAdd.ShowDialog()
         obvFrmAdd.BringToFront()
+        obvFrmAdd.Dispose()
 
     End Sub
 
@@ -145,6 +147,7 @@ Public Class FrmMain
             Me.Hide()
             obvFrmEnterName = New FrmEnterName
             obvFrmEnterName.ShowDialog()
+            obvFrmEnterName.Dispose()
 
         Else
             MessageBox.Show("Please Add Test First")
