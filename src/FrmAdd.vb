@@ -66,8 +66,9 @@ Public Class FrmAdd
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
 
         ' Speak blocks until the word has been read aloud.
-        Dim speechSynth As New SpeechSynthesizer()
-        speechSynth.Speak(txtWords.Text)
+        Using speechSynth As New SpeechSynthesizer()
+            speechSynth.Speak(txtWords.Text)
+        End Using
 
     End Sub 'Speak
 
@@ -108,20 +109,22 @@ Public Class FrmAdd
 
                             ' Each entry with a picture gets a new unique file name that keeps the
                             ' source extension, e.g. "cat.jpg" becomes "<guid>.jpg". Entries with
-                            ' no path keep their ImageName.
+                            ' no path have no picture, as the old files are deleted after an edit.
                             obvTest_Detailss.ImageName = Guid.NewGuid.ToString & Path.GetExtension(obvTest_Detailss.path)
+                        Else
+                            obvTest_Detailss.ImageName = ""
                         End If
                     Next
 
                 End If
 
                 If Test_Name.EditSave = True Then
-                    Dim testid As Integer = Convert.ToInt16(ListBox1.SelectedValue)
+                    Dim testid As Integer = Convert.ToInt32(ListBox1.SelectedValue)
                     ' The old detail rows are read before Update so their image files can be
-                    ' deleted afterwards.
+                    ' deleted afterwards, once the update has been stored.
                     Dim ds As DataSet = BAL.GetobvTestDetails(testid)
                     obvTest_Master.TestID = testid
-                    BAL.Update(obvTest_Master, testcollection.Values.ToList)
+                    If BAL.Update(obvTest_Master, testcollection.Values.ToList) < 1 Then Throw New DataException("The test could not be saved")
                     If ds.Tables(0).Rows.Count >= 1 Then
 
                         For Each dr As DataRow In ds.Tables(0).Rows
@@ -132,7 +135,7 @@ Public Class FrmAdd
                     End If
                 Else
 
-                    BAL.Insert(obvTest_Master, testcollection.Values.ToList)
+                    If BAL.Insert(obvTest_Master, testcollection.Values.ToList) < 1 Then Throw New DataException("The test could not be saved")
                 End If
                 showtest()
                 Cancel()
@@ -141,6 +144,7 @@ Public Class FrmAdd
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Test")
         Finally
 
         End Try
@@ -192,7 +196,10 @@ Public Class FrmAdd
                                 Clearall()
                                 obvTest_Details = testcollection.Item(currentPosition)
                                 lblCurrentquestion.Text = obvTest_Details.QuestionNumber.ToString()
-                                PictureBox1.Load(obvTest_Details.path.Replace("\"c, Path.DirectorySeparatorChar))
+                                ' A question whose picture was deleted or is missing has no path.
+                                If obvTest_Details.path <> "" Then
+                                    PictureBox1.Load(obvTest_Details.path.Replace("\"c, Path.DirectorySeparatorChar))
+                                End If
                                 dialog.FileName = obvTest_Details.path
                                 txtWords.Text = obvTest_Details.WordName
                             Else
@@ -246,7 +253,10 @@ Public Class FrmAdd
             If testcollection.ContainsKey(currentPosition) Then
 
                 obvTest_Details = testcollection.Item(currentPosition)
-                PictureBox1.Load(obvTest_Details.path.Replace("\"c, Path.DirectorySeparatorChar))
+                PictureBox1.Image = Nothing
+                If obvTest_Details.path <> "" Then
+                    PictureBox1.Load(obvTest_Details.path.Replace("\"c, Path.DirectorySeparatorChar))
+                End If
                 dialog.FileName = obvTest_Details.path
                 txtWords.Text = obvTest_Details.WordName
                 lblCurrentquestion.Text = currentPosition.ToString()
@@ -280,9 +290,10 @@ Public Class FrmAdd
             ' Zoom keeps the picture's proportions, replacing the designer's StretchImage.
             PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
 
-            Dim file = New Bitmap(dialog.FileName)
-
-            PictureBox1.Image = file
+            ' A copy is shown, so that the file is not held open.
+            Using file = New Bitmap(dialog.FileName)
+                PictureBox1.Image = New Bitmap(file)
+            End Using
 
         End If
     End Sub
@@ -290,7 +301,7 @@ Public Class FrmAdd
     Private Sub btn_Edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Edit.Click
         Try
             ' SelectedValue is the TestID because of the ValueMember set in showtest.
-            Dim testid As Integer = Convert.ToInt16(ListBox1.SelectedValue)
+            Dim testid As Integer = Convert.ToInt32(ListBox1.SelectedValue)
             Dim ds As DataSet = BAL.GetobvTestDetails(testid)
             dialog = New OpenFileDialog()
 

@@ -16,6 +16,7 @@ Public Class FrmAward
     Private Sub GetFormImage()
 
         Dim g As Graphics = Me.CreateGraphics()
+        If formImage IsNot Nothing Then formImage.Dispose()
         formImage = New Bitmap(Me.Size.Width, Me.Size.Height, g)
         Dim m As Graphics = Graphics.FromImage(formImage)
         Dim dc1 As IntPtr = g.GetHdc
@@ -32,6 +33,8 @@ Public Class FrmAward
         ' Each Graphics stays locked until its HDC is released.
         g.ReleaseHdc(dc1)
         m.ReleaseHdc(dc2)
+        g.Dispose()
+        m.Dispose()
 
     End Sub
 
@@ -76,10 +79,9 @@ Public Class FrmAward
 #End Region
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Closes this form, then shows a new FrmMain modally, so this handler returns only after
-        ' that main screen closes.
+        ' Closes this form, then shows a new FrmMain.
         Me.Close()
         obvFrmMain = New FrmMain
-        obvFrmMain.ShowDialog()
+        obvFrmMain.Show()
     End Sub
 End Class

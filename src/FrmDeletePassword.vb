@@ -45,7 +45,7 @@ Public Class FrmDeletePassword
     End Sub
 
     Private Sub FrmDeletePassword_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Any load error is swallowed, leaving stvpassword and stvhint Nothing.
+        ' A load error is shown, leaving stvpassword and stvhint Nothing.
         Try
             dt = New DataTable
             BAL = New TestBal
@@ -62,7 +62,7 @@ Public Class FrmDeletePassword
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show("The Password could not be Loaded", "Password")
         End Try
     End Sub
 End Class

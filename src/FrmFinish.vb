@@ -21,7 +21,7 @@ Public Class FrmFinish
     Private Sub button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button1.Click
         Me.Close()
         obvFrmMain = New FrmMain
-        obvFrmMain.ShowDialog()
+        obvFrmMain.Show()
     End Sub
     Private Sub btn_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_exit.Click
         ' Counts down because each closed form leaves OpenForms, shifting later indices; this form

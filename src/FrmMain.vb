@@ -24,9 +24,8 @@ Public Class FrmMain
         Dim Aid As Integer
         Dim AddressDatarow As DataRow
         Try
-            ' The ID must fit in Int16 (up to 32767). Any exception here or below is swallowed,
-            ' and the test row then stays.
-            Aid = Convert.ToInt16(ListBox1.SelectedValue)
+            ' Any exception here or below is shown, and the test row then stays.
+            Aid = Convert.ToInt32(ListBox1.SelectedValue)
             ' The image names are read before the test is deleted, because the detail rows are
             ' gone afterwards.
             ds = BAL.GetobvTestDetails(Aid)
@@ -40,7 +39,7 @@ Public Class FrmMain
             ' This runs only if every picture file was deleted without an exception.
             BAL.DeleteTest(Aid)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Delete Test")
         End Try
     End Sub
 
@@ -55,7 +54,7 @@ Public Class FrmMain
     Private Sub btn_start_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_start.Click
         If ListBox1.Items.Count >= 1 Then
             If ListBox1.SelectedValue.ToString <> "" Then
-                Test_Name.TestId = Convert.ToInt16(ListBox1.SelectedValue)
+                Test_Name.TestId = Convert.ToInt32(ListBox1.SelectedValue)
                 Test_Name.Alltest = False
                 Me.Hide()
                 obvFrmEnterName = New FrmEnterName

@@ -8,11 +8,11 @@ Public Class FrmPassword
     End Sub
 
     ''' <summary>
-    ''' Either field alone is enough to save, so a hint with an empty password is accepted.
+    ''' A password is needed to save; the hint may be left empty.
     ''' </summary>
     Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles btn_ok.Click
         BAL = New TestBal
-        If (txt_password.Text <> "" OrElse txt_hint.Text <> "") Then
+        If (txt_password.Text <> "") Then
             ' Only a True result closes this form and opens a new main form; otherwise nothing
             ' visible happens.
             If (BAL.InsertPassword(txt_password.Text, txt_hint.Text) = True) Then

@@ -46,11 +46,12 @@ Public Class FrmTest
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
-        Dim reader = New SpeechSynthesizer
-        ' The trackbar runs from -10 to 1, so speech can be slowed fully but sped up by only one
-        ' step.
-        reader.Rate = tbarRateOfSpeech.Value
-        reader.Speak(answer)
+        Using reader = New SpeechSynthesizer
+            ' The trackbar runs from -10 to 1, so speech can be slowed fully but sped up by only one
+            ' step.
+            reader.Rate = tbarRateOfSpeech.Value
+            reader.Speak(answer)
+        End Using
     End Sub
     Private Sub FrmTest_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     End Sub
@@ -80,7 +81,10 @@ Public Class FrmTest
                 obvFrmMain.Show()
             End If
         Catch ex As Exception
-
+            MessageBox.Show("The Questions could not be Loaded", "Test")
+            Me.Close()
+            obvFrmMain = New FrmMain
+            obvFrmMain.Show()
         End Try
     End Sub
     Public Sub Loadrecord()
@@ -89,14 +93,16 @@ Public Class FrmTest
                 answer = dtQuesation.Rows(counter).Item("WordName").ToString()
                 ' Counter is zero-based, so counter 0 of 5 shows "1  of  5".
                 lbl_counter.Text = (counter + 1).ToString & "  of  " & totalQues.ToString()
+                ' A question without a readable picture shows none, not the one before it.
+                PictureBox1.Image = Nothing
                 If IO.File.Exists(Application.StartupPath & "\\Images\\" & dtQuesation.Rows(counter).Item("Image").ToString()) Then
                     PictureBox1.Load((Application.StartupPath & "\\Images\\" & dtQuesation.Rows(counter).Item("Image").ToString()).Replace("\"c, IO.Path.DirectorySeparatorChar))
                 End If
             End If
+        Catch ex As Exception
+        Finally
             txt_answer.Text = ""
             txt_answer.Focus()
-        Catch ex As Exception
-
         End Try
 
     End Sub

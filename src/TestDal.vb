@@ -23,6 +23,9 @@ Public Class TestDal
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            obvOleDbConnection.Close()
+            obvOleDbConnection.Dispose()
         End Try
     End Function
 
@@ -61,7 +64,7 @@ Public Class TestDal
                 obvOleDbCommand.Parameters.AddWithValue("@Image", obvTestDetail.ImageName)
                 obvOleDbCommand.Parameters.AddWithValue("@TestID", obvTestMaster.TestID)
                 obvOleDbCommand.Parameters.AddWithValue("@QuestionNumber", obvTestDetail.QuestionNumber)
-                obvOleDbCommand.ExecuteNonQuery()
+                ret = obvOleDbCommand.ExecuteNonQuery()
                 Try
                     If File.Exists(obvTestDetail.path) Then
                         File.Copy(obvTestDetail.path, Application.StartupPath & "\\Images\\" & obvTestDetail.ImageName)
@@ -160,6 +163,9 @@ Public Class TestDal
             Return ds
         Catch ex As Exception
             Return ds
+        Finally
+            obvOleDbConnection.Close()
+            obvOleDbConnection.Dispose()
         End Try
     End Function
 
@@ -178,6 +184,9 @@ Public Class TestDal
             Return ds
         Catch ex As Exception
             Return ds
+        Finally
+            obvOleDbConnection.Close()
+            obvOleDbConnection.Dispose()
         End Try
     End Function
 
@@ -194,7 +203,10 @@ Public Class TestDal
             obvOleDbDataAdapter.Fill(ds, "TestPassword")
             Return ds.Tables(0)
         Catch ex As Exception
-            Return ds.Tables(0)
+            Throw
+        Finally
+            obvOleDbConnection.Close()
+            obvOleDbConnection.Dispose()
         End Try
     End Function
     Public Function DeleteTest(ByVal TestID As Integer) As Boolean
@@ -237,7 +249,10 @@ Public Class TestDal
             obvOleDbDataAdapter.Fill(ds, "test_details")
             Return ds.Tables(0)
         Catch ex As Exception
-            Return ds.Tables(0)
+            Throw
+        Finally
+            obvOleDbConnection.Close()
+            obvOleDbConnection.Dispose()
         End Try
     End Function
 End Class

@@ -3,6 +3,8 @@
 Namespace Global.System.Speech.Synthesis
 
     Public Class SpeechSynthesizer
+        Implements IDisposable
+
         ''' <summary>
         ''' -10 (slowest) to 10 (fastest) around the normal speed 0.
         ''' </summary>
@@ -21,6 +23,12 @@ Namespace Global.System.Speech.Synthesis
                 espeak.StandardInput.Close()
                 espeak.WaitForExit()
             End Using
+        End Sub
+
+        ''' <summary>
+        ''' Holds nothing between calls: each Speak's espeak-ng has ended when it returns.
+        ''' </summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 End Namespace

@@ -17,7 +17,7 @@ Public Class DataJobsTests
         Dim testId As Integer = SaveTest("Animals", "cat", "dog")
         Dim master As New callaNor.Test_Master() With {.TestID = testId, .TestName = "Pets", .TotalQuestion = 2}
 
-        BAL.Update(master, Questions("kitten", "puppy"))
+        Assert.Equal(1, BAL.Update(master, Questions("kitten", "puppy")))
 
         Assert.Equal("Pets", BAL.GetTestMasters().Tables(0).Rows(0)("TestName"))
         Assert.Equal({"kitten", "puppy"}, Words(BAL.GetTestQuesations(testId)))

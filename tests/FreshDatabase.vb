@@ -35,6 +35,23 @@ Public MustInherit Class FreshDatabase
         Return questions.Rows.Cast(Of DataRow)().Select(Function(row) row("WordName").ToString()).ToArray()
     End Function
 
+    ''' <summary>
+    ''' Runs SQL on this test's database past the program, to break it as a damaged file would.
+    ''' </summary>
+    Protected Sub RunOnDatabase(ByVal sql As String)
+        Using database As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(folder, "callaNor.mdb")), command As New Mono.Data.Sqlite.SqliteCommand(sql, database)
+            database.Open()
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Points the program at a folder that does not exist, so that no database can be opened.
+    ''' </summary>
+    Protected Sub LoseDatabase()
+        AppDomain.CurrentDomain.SetData("DataDirectory", Path.Combine(folder, "missing"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
             form.Close()
