@@ -34,6 +34,18 @@ Public Class ScreenTests
     End Function
 
     ''' <summary>
+    ''' Saves a red 40 by 30 picture in the temporary folder and returns its path.
+    ''' </summary>
+    Private Shared Function SaveRedPicture() As String
+        Dim picture As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
+        Using bitmap As New Bitmap(40, 30)
+            Graphics.FromImage(bitmap).Clear(Color.Red)
+            bitmap.Save(picture)
+        End Using
+        Return picture
+    End Function
+
+    ''' <summary>
     ''' Stands for the add screen's Browse: the picture shown, and the dialog it leaves behind.
     ''' </summary>
     Private Shared Sub Browse(ByVal add As callaNor.FrmAdd, ByVal fileName As String)
@@ -80,10 +92,7 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub AddScreenStepsBackAndForthOverAQuestionWithNoPicture()
-        Dim picture As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
-        Using bitmap As New Bitmap(4, 4)
-            bitmap.Save(picture)
-        End Using
+        Dim picture As String = SaveRedPicture()
         Dim add As callaNor.FrmAdd = AddScreenOnItsFirstWord(3)
         Browse(add, picture)
         Click(add, "Btn_nextword")
@@ -117,11 +126,7 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub TestScreenShowsTheWordsPictureFromImages()
-        Dim picture As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
-        Using bitmap As New Bitmap(40, 30)
-            Graphics.FromImage(bitmap).Clear(Color.Red)
-            bitmap.Save(picture)
-        End Using
+        Dim picture As String = SaveRedPicture()
         Dim stored As String = Path.Combine(Application.StartupPath, "Images", Path.GetFileName(picture))
         Directory.CreateDirectory(Path.GetDirectoryName(stored))
         Dim master As New callaNor.Test_Master() With {.TestName = "Animals", .TotalQuestion = 1}
