@@ -4,15 +4,15 @@ Imports System.Speech.Synthesis
 Imports System.IO
 
 Public Class FrmAdd
-    Private obvFrmMain As FrmMain
+    Private objFrmMain As FrmMain
     Dim i As Integer = 0
     Dim dialog As OpenFileDialog
     Public testcollection As New Dictionary(Of Integer, Test_Details)()
     Dim currentquestion As Integer = 0
     Dim currentPosition As Integer = 0
     Dim totalquesation As Integer = 0
-    Private obvTest_Details As Test_Details
-    Private obvTest_Master As Test_Master
+    Private objTest_Details As Test_Details
+    Private objTest_Master As Test_Master
     Dim BAL As New TestBal()
 
     ''' <summary>
@@ -41,16 +41,16 @@ Public Class FrmAdd
 
         testcollection.Clear()
         For Each dr As DataRow In dt.Rows
-            obvTest_Details = New Test_Details
-            obvTest_Details.TestID = Convert.ToInt32(dr.Item("TestID"))
-            obvTest_Details.QuestionNumber = Convert.ToInt32(dr.Item("QuestionNumber"))
+            objTest_Details = New Test_Details
+            objTest_Details.TestID = Convert.ToInt32(dr.Item("TestID"))
+            objTest_Details.QuestionNumber = Convert.ToInt32(dr.Item("QuestionNumber"))
 
             If File.Exists(Application.StartupPath & "\Images\" & dr.Item("Image").ToString()) Then
-                obvTest_Details.path = Application.StartupPath & "\Images\" & dr.Item("Image").ToString()
+                objTest_Details.path = Application.StartupPath & "\Images\" & dr.Item("Image").ToString()
             End If
-            obvTest_Details.WordName = dr.Item("WordName").ToString
-            obvTest_Details.ImageName = dr.Item("Image").ToString
-            testcollection.Add(obvTest_Details.QuestionNumber, obvTest_Details)
+            objTest_Details.WordName = dr.Item("WordName").ToString
+            objTest_Details.ImageName = dr.Item("Image").ToString
+            testcollection.Add(objTest_Details.QuestionNumber, objTest_Details)
         Next
 
     End Sub
@@ -97,22 +97,22 @@ Public Class FrmAdd
             If txtTestName.Text <> "" AndAlso NumericUpDown1.Value > 0 Then
                 ' Stores the word and picture on screen before the collection is written.
                 Btn_nextword_Click(sender, e)
-                obvTest_Master = New Test_Master()
-                obvTest_Master.TestName = txtTestName.Text
-                obvTest_Master.TotalQuestion = Convert.ToInt16(NumericUpDown1.Value)
+                objTest_Master = New Test_Master()
+                objTest_Master.TestName = txtTestName.Text
+                objTest_Master.TotalQuestion = Convert.ToInt16(NumericUpDown1.Value)
 
                 If testcollection.Count >= 1 Then
 
-                    For Each obvTest_Detailss As Test_Details In testcollection.Values
+                    For Each objTestDetail As Test_Details In testcollection.Values
 
-                        If obvTest_Detailss.path <> "" Then
+                        If objTestDetail.path <> "" Then
 
                             ' Each entry with a picture gets a new unique file name that keeps the
                             ' source extension, e.g. "cat.jpg" becomes "<guid>.jpg". Entries with
                             ' no path have no picture, as the old files are deleted after an edit.
-                            obvTest_Detailss.ImageName = Guid.NewGuid.ToString & Path.GetExtension(obvTest_Detailss.path)
+                            objTestDetail.ImageName = Guid.NewGuid.ToString & Path.GetExtension(objTestDetail.path)
                         Else
-                            obvTest_Detailss.ImageName = ""
+                            objTestDetail.ImageName = ""
                         End If
                     Next
 
@@ -122,9 +122,9 @@ Public Class FrmAdd
                     Dim testid As Integer = Convert.ToInt32(ListBox1.SelectedValue)
                     ' The old detail rows are read before Update so their image files can be
                     ' deleted afterwards, once the update has been stored.
-                    Dim ds As DataSet = BAL.GetobvTestDetails(testid)
-                    obvTest_Master.TestID = testid
-                    If BAL.Update(obvTest_Master, testcollection.Values.ToList) < 1 Then Throw New DataException("The test could not be saved")
+                    Dim ds As DataSet = BAL.GetTestDetails(testid)
+                    objTest_Master.TestID = testid
+                    If BAL.Update(objTest_Master, testcollection.Values.ToList) < 1 Then Throw New DataException("The test could not be saved")
                     If ds.Tables(0).Rows.Count >= 1 Then
 
                         For Each dr As DataRow In ds.Tables(0).Rows
@@ -135,7 +135,7 @@ Public Class FrmAdd
                     End If
                 Else
 
-                    If BAL.Insert(obvTest_Master, testcollection.Values.ToList) < 1 Then Throw New DataException("The test could not be saved")
+                    If BAL.Insert(objTest_Master, testcollection.Values.ToList) < 1 Then Throw New DataException("The test could not be saved")
                 End If
                 showtest()
                 Cancel()
@@ -168,11 +168,11 @@ Public Class FrmAdd
                     ' currentquestion is the next question to append. A new entry is added only
                     ' when the screen is on that question and it is not stored yet.
                     If currentquestion = currentPosition And testcollection.ContainsKey(currentquestion) = False Then
-                        obvTest_Details = New Test_Details()
-                        obvTest_Details.QuestionNumber = currentquestion
-                        obvTest_Details.path = dialog.FileName.ToString()
-                        obvTest_Details.WordName = txtWords.Text
-                        testcollection.Add(currentquestion, obvTest_Details)
+                        objTest_Details = New Test_Details()
+                        objTest_Details.QuestionNumber = currentquestion
+                        objTest_Details.path = dialog.FileName.ToString()
+                        objTest_Details.WordName = txtWords.Text
+                        testcollection.Add(currentquestion, objTest_Details)
                         ' On the last question the entry is stored but the screen stays on it.
                         If totalquesation <> currentquestion Then
                             currentquestion += 1
@@ -194,14 +194,14 @@ Public Class FrmAdd
                             If testcollection.ContainsKey(currentPosition) Then
                                 lblCurrentquestion.Text = ""
                                 Clearall()
-                                obvTest_Details = testcollection.Item(currentPosition)
-                                lblCurrentquestion.Text = obvTest_Details.QuestionNumber.ToString()
+                                objTest_Details = testcollection.Item(currentPosition)
+                                lblCurrentquestion.Text = objTest_Details.QuestionNumber.ToString()
                                 ' A question whose picture was deleted or is missing has no path.
-                                If obvTest_Details.path <> "" Then
-                                    PictureBox1.Load(obvTest_Details.path.Replace("\"c, Path.DirectorySeparatorChar))
+                                If objTest_Details.path <> "" Then
+                                    PictureBox1.Load(objTest_Details.path.Replace("\"c, Path.DirectorySeparatorChar))
                                 End If
-                                dialog.FileName = obvTest_Details.path
-                                txtWords.Text = obvTest_Details.WordName
+                                dialog.FileName = objTest_Details.path
+                                txtWords.Text = objTest_Details.WordName
                             Else
                                 Clearall()
                                 dialog.FileName = ""
@@ -252,13 +252,13 @@ Public Class FrmAdd
 
             If testcollection.ContainsKey(currentPosition) Then
 
-                obvTest_Details = testcollection.Item(currentPosition)
+                objTest_Details = testcollection.Item(currentPosition)
                 PictureBox1.Image = Nothing
-                If obvTest_Details.path <> "" Then
-                    PictureBox1.Load(obvTest_Details.path.Replace("\"c, Path.DirectorySeparatorChar))
+                If objTest_Details.path <> "" Then
+                    PictureBox1.Load(objTest_Details.path.Replace("\"c, Path.DirectorySeparatorChar))
                 End If
-                dialog.FileName = obvTest_Details.path
-                txtWords.Text = obvTest_Details.WordName
+                dialog.FileName = objTest_Details.path
+                txtWords.Text = objTest_Details.WordName
                 lblCurrentquestion.Text = currentPosition.ToString()
             End If
 
@@ -302,7 +302,7 @@ Public Class FrmAdd
         Try
             ' SelectedValue is the TestID because of the ValueMember set in showtest.
             Dim testid As Integer = Convert.ToInt32(ListBox1.SelectedValue)
-            Dim ds As DataSet = BAL.GetobvTestDetails(testid)
+            Dim ds As DataSet = BAL.GetTestDetails(testid)
             dialog = New OpenFileDialog()
 
             If ds.Tables(0).Rows.Count >= 1 Then
@@ -341,11 +341,11 @@ Public Class FrmAdd
     Public Sub Cancel()
 
         ' A new main form is opened after this one closes.
-        obvFrmMain = New FrmMain()
+        objFrmMain = New FrmMain()
 
         Me.Close()
 
-        obvFrmMain.Show()
+        objFrmMain.Show()
 
     End Sub
 

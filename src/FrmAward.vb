@@ -1,8 +1,8 @@
 Imports System.Drawing.Printing
 
 Public Class FrmAward
-    Dim obvFrmAward As FrmAward
-    Dim obvFrmMain As FrmMain
+    Dim objFrmAward As FrmAward
+    Dim objFrmMain As FrmMain
 
 #Region "Print Sub Routine"
 
@@ -81,7 +81,7 @@ Public Class FrmAward
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Closes this form, then shows a new FrmMain.
         Me.Close()
-        obvFrmMain = New FrmMain
-        obvFrmMain.Show()
+        objFrmMain = New FrmMain
+        objFrmMain.Show()
     End Sub
 End Class

@@ -3,22 +3,22 @@ Imports BusinessLogicLayer
 Public Class FrmDeletePassword
     Private dt As DataTable
     Private BAL As TestBal
-    Private stvpassword As String
-    Private stvhint As String
-    Dim obvFormmain As FrmMain
+    Private strpassword As String
+    Private strhint As String
+    Dim objFormmain As FrmMain
     Public Sub New()
         InitializeComponent()
 
     End Sub
 
     Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
-        ' Ordinal match: case counts and culture is ignored. stvpassword stays Nothing when
+        ' Ordinal match: case counts and culture is ignored. strpassword stays Nothing when
         ' loading fails, so no entry is accepted then.
-        If stvpassword IsNot Nothing AndAlso String.Equals(txt_password.Text, stvpassword, StringComparison.Ordinal) Then
+        If strpassword IsNot Nothing AndAlso String.Equals(txt_password.Text, strpassword, StringComparison.Ordinal) Then
             CorrPass = True
             Me.Close()
-            obvFormmain = New FrmMain()
-            obvFormmain.Show()
+            objFormmain = New FrmMain()
+            objFormmain.Show()
 
         Else
             MessageBox.Show("Wrong Password Entered")
@@ -31,13 +31,13 @@ Public Class FrmDeletePassword
     Private Sub txt_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_cancel.Click
         ' Cancel also returns to the main screen, but leaves CorrPass unset.
         Me.Close()
-        obvFormmain = New FrmMain()
-        obvFormmain.Show()
+        objFormmain = New FrmMain()
+        objFormmain.Show()
     End Sub
 
     Private Sub lbl_hint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_hint.Click
         lbl_hinttext.Visible = True
-        lbl_hinttext.Text = stvhint
+        lbl_hinttext.Text = strhint
     End Sub
 
     Private Sub FrmDeletePassword_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
@@ -45,7 +45,7 @@ Public Class FrmDeletePassword
     End Sub
 
     Private Sub FrmDeletePassword_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' A load error is shown, leaving stvpassword and stvhint Nothing.
+        ' A load error is shown, leaving strpassword and strhint Nothing.
         Try
             dt = New DataTable
             BAL = New TestBal
@@ -53,12 +53,12 @@ Public Class FrmDeletePassword
             If dt.Rows.Count >= 1 Then
                 ' Only the last row counts when several passwords are stored.
                 Dim lastIndex As Integer = dt.Rows.Count - 1
-                stvpassword = dt.Rows(lastIndex)("Password").ToString
-                stvhint = dt.Rows(lastIndex)("HintPassword").ToString
+                strpassword = dt.Rows(lastIndex)("Password").ToString
+                strhint = dt.Rows(lastIndex)("HintPassword").ToString
 
 
             Else
-                stvpassword = String.Empty
+                strpassword = String.Empty
             End If
 
         Catch ex As Exception

@@ -2,7 +2,7 @@ Imports System
 Imports System.Data.SqlClient
 
 Public Class FrmEnterName
-    Private obvFrmTest As FrmTest
+    Private objFrmTest As FrmTest
     Private BAL As New TestBal
     Public Sub New()
 
@@ -16,8 +16,8 @@ Public Class FrmEnterName
             ' FrmFinish later shows this as the child's name.
             Test_Name.UserName = txt_Name.Text
             Me.Close()
-            obvFrmTest = New FrmTest
-            obvFrmTest.ShowDialog()
+            objFrmTest = New FrmTest
+            objFrmTest.ShowDialog()
         Else
             MessageBox.Show("Please Enter Your Name")
 

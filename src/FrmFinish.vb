@@ -4,24 +4,24 @@ Public Class FrmFinish
     ''' </summary>
     Public totalQues As Integer = 0
     Public rightAnswer As Integer = 0
-    Private obvFrmAward As FrmAward
-    Private obvFrmMain As FrmMain
+    Private objFrmAward As FrmAward
+    Private objFrmMain As FrmMain
 
     Public Sub New()
         InitializeComponent()
     End Sub
 
     Private Sub Btn_award_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_award.Click
-        obvFrmAward = New FrmAward
+        objFrmAward = New FrmAward
 
         Me.Close()
-        obvFrmAward.Show()
+        objFrmAward.Show()
     End Sub
 
     Private Sub button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button1.Click
         Me.Close()
-        obvFrmMain = New FrmMain
-        obvFrmMain.Show()
+        objFrmMain = New FrmMain
+        objFrmMain.Show()
     End Sub
     Private Sub btn_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_exit.Click
         ' Counts down because each closed form leaves OpenForms, shifting later indices; this form

@@ -1,9 +1,9 @@
 Public Class FrmMain
-    Private obvFrmTest As FrmTest
-    Private obvFrmEnterName As FrmEnterName
-    Private obvFrmAdd As FrmAdd
-    Private obvFrmPassword As FrmPassword
-    Private obvFrmDeletePassword As FrmDeletePassword
+    Private objFrmTest As FrmTest
+    Private objFrmEnterName As FrmEnterName
+    Private objFrmAdd As FrmAdd
+    Private objFrmPassword As FrmPassword
+    Private objFrmDeletePassword As FrmDeletePassword
     Dim DAL As TestDal
     Dim BAL As New TestBal
     Dim ds As DataSet
@@ -28,7 +28,7 @@ Public Class FrmMain
             Aid = Convert.ToInt32(ListBox1.SelectedValue)
             ' The image names are read before the test is deleted, because the detail rows are
             ' gone afterwards.
-            ds = BAL.GetobvTestDetails(Aid)
+            ds = BAL.GetTestDetails(Aid)
             If ds.Tables(0).Rows.Count >= 1 Then
                 For Each AddressDatarow In ds.Tables(0).Rows
                     If System.IO.File.Exists(Application.StartupPath + "\\Images\\" + AddressDatarow("Image").ToString) Then
@@ -57,10 +57,10 @@ Public Class FrmMain
                 Test_Name.TestId = Convert.ToInt32(ListBox1.SelectedValue)
                 Test_Name.Alltest = False
                 Me.Hide()
-                obvFrmEnterName = New FrmEnterName
-                obvFrmEnterName.ShowDialog()
-                obvFrmEnterName.BringToFront()
-                obvFrmEnterName.Dispose()
+                objFrmEnterName = New FrmEnterName
+                objFrmEnterName.ShowDialog()
+                objFrmEnterName.BringToFront()
+                objFrmEnterName.Dispose()
             Else
                 MessageBox.Show("Please Select Test From List")
             End If
@@ -84,10 +84,10 @@ Public Class FrmMain
     Private Sub Btn_pasword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_pasword.Click
 
         Me.SendToBack()
-        obvFrmPassword = New FrmPassword
-        obvFrmPassword.ShowDialog()
-        obvFrmPassword.BringToFront()
-        obvFrmPassword.Dispose()
+        objFrmPassword = New FrmPassword
+        objFrmPassword.ShowDialog()
+        objFrmPassword.BringToFront()
+        objFrmPassword.Dispose()
 
     End Sub
 
@@ -109,9 +109,9 @@ Public Class FrmMain
                     ' Any row means a password is set, so the delete then needs the dialog to set
                     ' CorrPass.
                     If dt.Rows.Count >= 1 Then
-                        obvFrmDeletePassword = New FrmDeletePassword
-                        obvFrmDeletePassword.BringToFront()
-                        obvFrmDeletePassword.ShowDialog()
+                        objFrmDeletePassword = New FrmDeletePassword
+                        objFrmDeletePassword.BringToFront()
+                        objFrmDeletePassword.ShowDialog()
                         If Test_Name.CorrPass = True Then
                             DeleteTest()
                         End If
@@ -132,10 +132,10 @@ Public Class FrmMain
     Private Sub Btn_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_new.Click
 
         Me.Hide()
-        obvFrmAdd = New FrmAdd
-        obvFrmAdd.ShowDialog()
-        obvFrmAdd.BringToFront()
-        obvFrmAdd.Dispose()
+        objFrmAdd = New FrmAdd
+        objFrmAdd.ShowDialog()
+        objFrmAdd.BringToFront()
+        objFrmAdd.Dispose()
 
     End Sub
 
@@ -144,9 +144,9 @@ Public Class FrmMain
             ' TestId keeps its last value, and Alltest tells the next screens to ignore it.
             Test_Name.Alltest = True
             Me.Hide()
-            obvFrmEnterName = New FrmEnterName
-            obvFrmEnterName.ShowDialog()
-            obvFrmEnterName.Dispose()
+            objFrmEnterName = New FrmEnterName
+            objFrmEnterName.ShowDialog()
+            objFrmEnterName.Dispose()
 
         Else
             MessageBox.Show("Please Add Test First")

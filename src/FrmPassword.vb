@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 Public Class FrmPassword
-    Dim obvFrmmain As FrmMain
+    Dim objFrmmain As FrmMain
     Dim BAL As TestBal
     Public Sub New()
         ' This call is required by the Windows Form Designer.
@@ -18,8 +18,8 @@ Public Class FrmPassword
             If (BAL.InsertPassword(txt_password.Text, txt_hint.Text) = True) Then
                 Me.Close()
                 MessageBox.Show("Password has Saved Successfully", "Password")
-                obvFrmmain = New FrmMain
-                obvFrmmain.Show()
+                objFrmmain = New FrmMain
+                objFrmmain.Show()
             End If
         Else
             MessageBox.Show("Please Enter Password Details")

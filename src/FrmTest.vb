@@ -8,8 +8,8 @@ Public Class FrmTest
     Public totalQues As Integer = 0
     Public rightAnswer As Integer = 0
     Public answer As String = ""
-    Dim obvFrmAnswer As New FrmAnswer
-    Dim obvFrmMain As New FrmMain
+    Dim objFrmAnswer As New FrmAnswer
+    Dim objFrmMain As New FrmMain
     Private Sub Btn_ok_Click(sender As Object, e As EventArgs) Handles Btn_ok.Click
         ' Letter case is ignored; any other difference, spaces included, counts as wrong.
         If answer.ToUpper() = txt_answer.Text.ToUpper() Then
@@ -18,7 +18,7 @@ Public Class FrmTest
         Else
             Test_Name.TestAnswer = False
         End If
-        obvFrmAnswer.ShowDialog()
+        objFrmAnswer.ShowDialog()
         ' Advancing first makes Loadrecord show the next word; after the last one, e.g. the fifth
         ' of five, counter equals totalQues and the test ends.
         counter = counter + 1
@@ -77,14 +77,14 @@ Public Class FrmTest
             Else
                 MessageBox.Show("No Question Defined For me to Test")
                 Me.Close()
-                obvFrmMain = New FrmMain
-                obvFrmMain.Show()
+                objFrmMain = New FrmMain
+                objFrmMain.Show()
             End If
         Catch ex As Exception
             MessageBox.Show("The Questions could not be Loaded", "Test")
             Me.Close()
-            obvFrmMain = New FrmMain
-            obvFrmMain.Show()
+            objFrmMain = New FrmMain
+            objFrmMain.Show()
         End Try
     End Sub
     Public Sub Loadrecord()

@@ -1,12 +1,12 @@
 Public Class TestBal
     Private DAL As TestDal
 
-    Public Function Insert(ByVal obvTestMaster As Test_Master, ByVal obvTestDetails As List(Of Test_Details)) As Integer
+    Public Function Insert(ByVal objTestMaster As Test_Master, ByVal objTestDetails As List(Of Test_Details)) As Integer
         DAL = New TestDal
         Try
-            Dim ret As Integer = DAL.Insert_Master(obvTestMaster, obvTestDetails)
+            Dim ret As Integer = DAL.Insert_Master(objTestMaster, objTestDetails)
             If ret >= 1 Then
-                ret = DAL.Insert_Detail(obvTestMaster, obvTestDetails)
+                ret = DAL.Insert_Detail(objTestMaster, objTestDetails)
             End If
             Return ret
         Catch ex As Exception
@@ -15,12 +15,12 @@ Public Class TestBal
             DAL = Nothing
         End Try
     End Function
-    Public Function Update(ByVal obvTestMaster As Test_Master, ByVal obvTestDetails As List(Of Test_Details)) As Integer
+    Public Function Update(ByVal objTestMaster As Test_Master, ByVal objTestDetails As List(Of Test_Details)) As Integer
         DAL = New TestDal
         Try
-            Dim ret As Integer = DAL.Update(obvTestMaster, obvTestDetails)
+            Dim ret As Integer = DAL.Update(objTestMaster, objTestDetails)
             If ret >= 1 Then
-                ret = DAL.Update_Detail(obvTestMaster, obvTestDetails)
+                ret = DAL.Update_Detail(objTestMaster, objTestDetails)
             End If
             Return ret
         Catch ex As Exception
@@ -64,10 +64,10 @@ Public Class TestBal
             DAL = Nothing
         End Try
     End Function
-    Public Function GetobvTestDetails(ByVal TestID As Integer) As DataSet
+    Public Function GetTestDetails(ByVal TestID As Integer) As DataSet
         DAL = New TestDal
         Try
-            Return DAL.GetobvTestDetails(TestID)
+            Return DAL.GetTestDetails(TestID)
         Catch ex As Exception
 
         Finally

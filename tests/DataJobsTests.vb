@@ -31,7 +31,7 @@ Public Class DataJobsTests
         Assert.True(BAL.DeleteTest(deleted))
 
         Assert.Equal({kept}, BAL.GetTestMasters().Tables(0).Rows.Cast(Of DataRow)().Select(Function(row) Convert.ToInt32(row("TestID"))))
-        Assert.Empty(BAL.GetobvTestDetails(deleted).Tables(0).Rows)
+        Assert.Empty(BAL.GetTestDetails(deleted).Tables(0).Rows)
         Assert.Equal({"red"}, Words(BAL.GetTestQuesations(kept)))
     End Sub
 
