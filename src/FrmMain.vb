@@ -21,23 +21,23 @@ Public Class FrmMain
     End Sub
 
     Private Sub DeleteTest()
-        Dim Aid As Integer
-        Dim AddressDatarow As DataRow
+        Dim testid As Integer
+        Dim dr As DataRow
         Try
             ' Any exception here or below is shown, and the test row then stays.
-            Aid = Convert.ToInt32(ListBox1.SelectedValue)
+            testid = Convert.ToInt32(ListBox1.SelectedValue)
             ' The image names are read before the test is deleted, because the detail rows are
             ' gone afterwards.
-            ds = BAL.GetTestDetails(Aid)
+            ds = BAL.GetTestDetails(testid)
             If ds.Tables(0).Rows.Count >= 1 Then
-                For Each AddressDatarow In ds.Tables(0).Rows
-                    If System.IO.File.Exists(Application.StartupPath + "\\Images\\" + AddressDatarow("Image").ToString) Then
-                        System.IO.File.Delete(Application.StartupPath + "\\Images\\" + AddressDatarow("Image").ToString)
+                For Each dr In ds.Tables(0).Rows
+                    If System.IO.File.Exists(Application.StartupPath + "\\Images\\" + dr("Image").ToString) Then
+                        System.IO.File.Delete(Application.StartupPath + "\\Images\\" + dr("Image").ToString)
                     End If
                 Next
             End If
             ' This runs only if every picture file was deleted without an exception.
-            BAL.DeleteTest(Aid)
+            BAL.DeleteTest(testid)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Delete Test")
         End Try
