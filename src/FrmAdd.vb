@@ -128,8 +128,8 @@ Public Class FrmAdd
                     If ds.Tables(0).Rows.Count >= 1 Then
 
                         For Each dr As DataRow In ds.Tables(0).Rows
-                            If File.Exists(Application.StartupPath & "\\Images\\" & dr.Item("Image").ToString()) Then
-                                File.Delete(Application.StartupPath & "\\Images\\" & dr.Item("Image").ToString())
+                            If File.Exists(Application.StartupPath & "\Images\" & dr.Item("Image").ToString()) Then
+                                File.Delete(Application.StartupPath & "\Images\" & dr.Item("Image").ToString())
                             End If
                         Next
                     End If
@@ -317,9 +317,9 @@ Public Class FrmAdd
                 lbltoalquestion.Text = NumericUpDown1.Value.ToString()
                 txtWords.Text = ds.Tables(0).Rows(0).Item("WordName").ToString()
                 txtTestName.Text = ListBox1.Text
-                If File.Exists(Application.StartupPath & "\\Images\\" & ds.Tables(0).Rows(0).Item("Image").ToString()) Then
-                    PictureBox1.Load((Application.StartupPath & "\\Images\\" & ds.Tables(0).Rows(0).Item("Image").ToString()).Replace("\"c, Path.DirectorySeparatorChar))
-                    dialog.FileName = Application.StartupPath & "\\Images\\" & ds.Tables(0).Rows(0).Item("Image").ToString()
+                If File.Exists(Application.StartupPath & "\Images\" & ds.Tables(0).Rows(0).Item("Image").ToString()) Then
+                    PictureBox1.Load((Application.StartupPath & "\Images\" & ds.Tables(0).Rows(0).Item("Image").ToString()).Replace("\"c, Path.DirectorySeparatorChar))
+                    dialog.FileName = Application.StartupPath & "\Images\" & ds.Tables(0).Rows(0).Item("Image").ToString()
                 End If
                 totalquesation = Convert.ToInt32(NumericUpDown1.Value)
                 currentPosition = 1

@@ -31,8 +31,8 @@ Public Class FrmMain
             ds = BAL.GetTestDetails(testid)
             If ds.Tables(0).Rows.Count >= 1 Then
                 For Each dr In ds.Tables(0).Rows
-                    If System.IO.File.Exists(Application.StartupPath + "\\Images\\" + dr("Image").ToString) Then
-                        System.IO.File.Delete(Application.StartupPath + "\\Images\\" + dr("Image").ToString)
+                    If System.IO.File.Exists(Application.StartupPath + "\Images\" + dr("Image").ToString) Then
+                        System.IO.File.Delete(Application.StartupPath + "\Images\" + dr("Image").ToString)
                     End If
                 Next
             End If

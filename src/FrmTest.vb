@@ -95,8 +95,8 @@ Public Class FrmTest
                 lbl_counter.Text = (counter + 1).ToString & "  of  " & totalQues.ToString()
                 ' A question without a readable picture shows none, not the one before it.
                 PictureBox1.Image = Nothing
-                If IO.File.Exists(Application.StartupPath & "\\Images\\" & dtQuesation.Rows(counter).Item("Image").ToString()) Then
-                    PictureBox1.Load((Application.StartupPath & "\\Images\\" & dtQuesation.Rows(counter).Item("Image").ToString()).Replace("\"c, IO.Path.DirectorySeparatorChar))
+                If IO.File.Exists(Application.StartupPath & "\Images\" & dtQuesation.Rows(counter).Item("Image").ToString()) Then
+                    PictureBox1.Load((Application.StartupPath & "\Images\" & dtQuesation.Rows(counter).Item("Image").ToString()).Replace("\"c, IO.Path.DirectorySeparatorChar))
                 End If
             End If
         Catch ex As Exception

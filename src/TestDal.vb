@@ -67,7 +67,7 @@ Public Class TestDal
                 ret = objOleDbCommand.ExecuteNonQuery()
                 Try
                     If File.Exists(objTestDetail.path) Then
-                        File.Copy(objTestDetail.path, Application.StartupPath & "\\Images\\" & objTestDetail.ImageName)
+                        File.Copy(objTestDetail.path, Application.StartupPath & "\Images\" & objTestDetail.ImageName)
                     End If
                 Catch ex As Exception
 
@@ -134,7 +134,7 @@ Public Class TestDal
                 ret = objOleDbCommand.ExecuteNonQuery()
                 If File.Exists(objTestDetail.path) Then
                     Try
-                        File.Copy(objTestDetail.path, Application.StartupPath & "\\Images\\" & objTestDetail.ImageName)
+                        File.Copy(objTestDetail.path, Application.StartupPath & "\Images\" & objTestDetail.ImageName)
                     Catch ex As Exception
 
                     End Try
