@@ -85,7 +85,7 @@ Public Class FrmAdd
             totalquesation = Convert.ToInt32(NumericUpDown1.Value)
             currentPosition += 1
             currentquestion += 1
-            lblCurrentquestion.Text = CStr(currentPosition) & ""
+            lblCurrentquestion.Text = CStr(currentPosition)
             btnOK.Enabled = False
         End If
 
@@ -156,7 +156,7 @@ Public Class FrmAdd
             ' When editing, an untouched dialog would hold no file name, so the stored path is
             ' reused to keep the existing picture.
             If Test_Name.EditSave AndAlso dialog.FileName = "" AndAlso testcollection(currentPosition).path <> "" Then
-                dialog.FileName = testcollection(currentPosition).path.ToString()
+                dialog.FileName = testcollection(currentPosition).path
             End If
 
             ' A question is only stored when the test name, word and picture are all present.
@@ -170,7 +170,7 @@ Public Class FrmAdd
                     If currentquestion = currentPosition And testcollection.ContainsKey(currentquestion) = False Then
                         objTest_Details = New Test_Details()
                         objTest_Details.QuestionNumber = currentquestion
-                        objTest_Details.path = dialog.FileName.ToString()
+                        objTest_Details.path = dialog.FileName
                         objTest_Details.WordName = txtWords.Text
                         testcollection.Add(currentquestion, objTest_Details)
                         ' On the last question the entry is stored but the screen stays on it.
@@ -183,7 +183,7 @@ Public Class FrmAdd
 
                     Else
                         ' Revisited question: overwrite it, then move forward.
-                        testcollection.Item(currentPosition).path = dialog.FileName.ToString()
+                        testcollection.Item(currentPosition).path = dialog.FileName
                         testcollection.Item(currentPosition).WordName = txtWords.Text
 
                         If totalquesation > currentPosition Then
@@ -205,7 +205,7 @@ Public Class FrmAdd
                             Else
                                 Clearall()
                                 dialog.FileName = ""
-                                lblCurrentquestion.Text = CStr(currentPosition) & ""
+                                lblCurrentquestion.Text = CStr(currentPosition)
                             End If
 
                         End If
@@ -243,7 +243,7 @@ Public Class FrmAdd
             ' Edits on screen are kept before moving back.
             If testcollection.ContainsKey(currentPosition) Then
 
-                testcollection.Item(currentPosition).path = dialog.FileName.ToString()
+                testcollection.Item(currentPosition).path = dialog.FileName
                 testcollection.Item(currentPosition).WordName = txtWords.Text
 
             End If
