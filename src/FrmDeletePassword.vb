@@ -47,7 +47,6 @@ Public Class FrmDeletePassword
     Private Sub FrmDeletePassword_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A load error is shown, leaving strpassword and strhint Nothing.
         Try
-            dt = New DataTable
             BAL = New TestBal
             dt = BAL.GetTestPassword()
             If dt.Rows.Count >= 1 Then

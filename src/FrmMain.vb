@@ -102,7 +102,6 @@ Public Class FrmMain
                     ' Reset before the dialog so that a true left over from an earlier delete
                     ' cannot skip the password check.
                     Test_Name.CorrPass = False
-                    dt = New Data.DataTable
                     BAL = New TestBal
                     dt = BAL.GetTestPassword()
 

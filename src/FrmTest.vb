@@ -61,7 +61,6 @@ Public Class FrmTest
             txt_answer.Focus()
             lbl_name.Text = "Welcome :" & Test_Name.UserName
             dtQuesation = New DataTable
-            dtQuesation.Clear()
             If Test_Name.Alltest = True Then
                 dtQuesation = BAL.GetTestQuesations(0)
             ElseIf Test_Name.TestId >= 1 Then

@@ -45,7 +45,6 @@ Public Class TestBal
 
     Public Function DeleteTest(ByVal testID As Integer) As Boolean
         DAL = New TestDal
-        Dim bRes As Boolean = False
         Try
             Return DAL.DeleteTest(testID)
         Catch ex As Exception
