@@ -29,7 +29,7 @@ Public Class FrmAward
         ' are 0; a 16-pixel frame would give HalfFrame 8.
         Dim HalfFrame As Integer = FrameWidth \ 2
         Dim TitleOffset As Integer = TitlebarHeight - HalfFrame
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + FrameWidth, Me.ClientRectangle.Height + TitlebarHeight, dc1, -HalfFrame, -TitleOffset, &HCC0020)
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + FrameWidth, Me.ClientRectangle.Height + TitlebarHeight, dc1, -HalfFrame, -TitleOffset, CopyPixelOperation.SourceCopy)
         ' Each Graphics stays locked until its HDC is released.
         g.ReleaseHdc(dc1)
         m.ReleaseHdc(dc2)
