@@ -11,7 +11,7 @@ Public Module Test_Name
     Public _alltest As Boolean = False ' True if begin test without selecting any test
     Public _corrPass As Boolean = False ' True if answer question with correct password
     Public _editSave As Boolean = False ' True if edited and saved test name or password
-    Public _TestAnswer As Boolean = False ' True if not answered all question
+    Public _TestAnswer As Boolean = False ' True if the last answer was right
     ''' <summary>
     ''' Right answers and total questions keep their values between tests until a caller sets them
     ''' again, so a new test must reset both before counting.
